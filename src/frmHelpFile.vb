@@ -65,7 +65,7 @@ Partial Public Class frmHelpFile
             '** is overloaded. In this overload of ShowHelp we give it a Control and a help file name.
             '** We also give it a HelpNavigator which tells the method where in the file
             '** to land.
-            Help.ShowHelp(Me, "..\HelpIntegration.exe", HelpNavigator.AssociateIndex)
+            Help.ShowHelp(Me, "Help\index.htm", HelpNavigator.TableOfContents)
         ElseIf rbtnGarnelinHelp.Checked Then
             '** Here we implement a class Help in namespace GarneLin. It's Shared Help.ShowHelp
             '** method will launch a page with a handle returned to the invoking code.
